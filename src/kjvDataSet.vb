@@ -1,0 +1,2 @@
+Partial Class kjvDataSet
+End Class
