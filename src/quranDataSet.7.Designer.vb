@@ -932,4 +932,6 @@ Partial Public Class quranDataSet
     Public Delegate Sub qortobiRowChangeEventHandler(ByVal sender As Object, ByVal e As qortobiRowChangeEvent)
     
     Public Delegate Sub rudoodRowChangeEventHandler(ByVal sender As Object, ByVal e As rudoodRowChangeEvent)
+    
+    Public Delegate Sub soraRowChangeEventHandler(ByVal sender As Object, ByVal e As soraRowChangeEvent)
 End Class
