@@ -20,22 +20,55 @@ Partial Class MDIParent1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip
+        Me.الإرسالالسريعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStrip = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
+        Me.openroom = New System.Windows.Forms.ToolStripTextBox
         Me.MenuStrip.SuspendLayout()
+        Me.ToolStrip.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip
         '
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الإرسالالسريعToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(792, 24)
         Me.MenuStrip.TabIndex = 5
         Me.MenuStrip.Text = "MenuStrip"
         '
+        'الإرسالالسريعToolStripMenuItem
+        '
+        Me.الإرسالالسريعToolStripMenuItem.Name = "الإرسالالسريعToolStripMenuItem"
+        Me.الإرسالالسريعToolStripMenuItem.Size = New System.Drawing.Size(95, 20)
+        Me.الإرسالالسريعToolStripMenuItem.Text = "الإرسال السريع"
+        '
+        'ToolStrip
+        '
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.openroom})
+        Me.ToolStrip.Location = New System.Drawing.Point(0, 24)
+        Me.ToolStrip.Name = "ToolStrip"
+        Me.ToolStrip.Size = New System.Drawing.Size(792, 25)
+        Me.ToolStrip.TabIndex = 6
+        Me.ToolStrip.Text = "ToolStrip"
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(40, 22)
+        Me.ToolStripLabel1.Text = "الغرفة:"
+        '
+        'openroom
+        '
+        Me.openroom.Name = "openroom"
+        Me.openroom.Size = New System.Drawing.Size(200, 25)
+        '
         'MDIParent1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 566)
+        Me.Controls.Add(Me.ToolStrip)
         Me.Controls.Add(Me.MenuStrip)
         Me.IsMdiContainer = True
         Me.MainMenuStrip = Me.MenuStrip
@@ -46,10 +79,16 @@ Partial Class MDIParent1
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.MenuStrip.ResumeLayout(False)
         Me.MenuStrip.PerformLayout()
+        Me.ToolStrip.ResumeLayout(False)
+        Me.ToolStrip.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents الإرسالالسريعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents openroom As System.Windows.Forms.ToolStripTextBox
 
 End Class

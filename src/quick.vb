@@ -65,7 +65,7 @@ Public Class quick
         getaya()
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        My.Computer.Clipboard.SetText("{" & sefr.Text & " إ " & eshah.Text & "}{ع " & adad.Text & RichTextBox1.Text.Trim & "}", TextDataFormat.UnicodeText)
+        My.Computer.Clipboard.SetText("{" & sefr.Text & " إ " & eshah.Text & "}{ع " & adad.Text & " " & RichTextBox1.Text.Trim & "}", TextDataFormat.UnicodeText)
         ' Palsend gets only a window handle, so the verse reaches it through the clipboard set
         ' just before.
         api.Palsend(MDIParent1.hwndi(1))

@@ -3,9 +3,18 @@
 Public Class MainWindowTests
     <Fact>
     Public Sub StartOpensTheMdiContainerWithItsMenu()
-        Dim main = LantaVik.My.MyProject.Forms.MDIParent1
+        Dim main = Forms.MDIParent1
         Assert.True(main.IsMdiContainer)
         Assert.Equal("برنامج النصوص", main.Text)
         Assert.Same(main.MenuStrip, main.MainMenuStrip)
+    End Sub
+
+    <Fact>
+    Public Sub ARoomThatIsNotFoundEmptiesOpenroom()
+        Dim main = Forms.MDIParent1
+        main.openroom.Text = "غرفة الأصدقاء"
+        Program.Raise(main.openroom, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("", main.openroom.Text)
+        Assert.Equal(IntPtr.Zero, main.hwndi(0))
     End Sub
 End Class

@@ -1,0 +1,28 @@
+''' <summary>
+''' The program's own windows, as it creates them: its default form instances, with the main
+''' window shown and each child opened from its menu.
+''' </summary>
+Friend Module Program
+    Public ReadOnly Property Forms() As LantaVik.My.MyProject.MyForms
+        Get
+            Return LantaVik.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Shows the main window on a fresh database and clicks the menu item that opens a child.
+    ''' </summary>
+    Public Sub Open(ByVal menuItem As Func(Of LantaVik.MDIParent1, ToolStripItem))
+        TestDatabase.Fresh()
+        Forms.MDIParent1.Show()
+        menuItem(Forms.MDIParent1).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event as a user's act would, through its protected On... method.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
+        Dim method = target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing)
+        method.Invoke(target, New Object() {args})
+    End Sub
+End Module
