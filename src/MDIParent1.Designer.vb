@@ -21,6 +21,8 @@ Partial Class MDIParent1
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip
         Me.الإرسالالسريعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.القاموسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.الكتابالمقدسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip = New System.Windows.Forms.ToolStrip
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
         Me.openroom = New System.Windows.Forms.ToolStripTextBox
@@ -30,7 +32,7 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الإرسالالسريعToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الإرسالالسريعToolStripMenuItem, Me.الكتابالمقدسToolStripMenuItem, Me.القاموسToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(792, 24)
@@ -42,6 +44,18 @@ Partial Class MDIParent1
         Me.الإرسالالسريعToolStripMenuItem.Name = "الإرسالالسريعToolStripMenuItem"
         Me.الإرسالالسريعToolStripMenuItem.Size = New System.Drawing.Size(95, 20)
         Me.الإرسالالسريعToolStripMenuItem.Text = "الإرسال السريع"
+        '
+        'الكتابالمقدسToolStripMenuItem
+        '
+        Me.الكتابالمقدسToolStripMenuItem.Name = "الكتابالمقدسToolStripMenuItem"
+        Me.الكتابالمقدسToolStripMenuItem.Size = New System.Drawing.Size(95, 20)
+        Me.الكتابالمقدسToolStripMenuItem.Text = "الكتاب المقدس"
+        '
+        'القاموسToolStripMenuItem
+        '
+        Me.القاموسToolStripMenuItem.Name = "القاموسToolStripMenuItem"
+        Me.القاموسToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
+        Me.القاموسToolStripMenuItem.Text = "القاموس"
         '
         'ToolStrip
         '
@@ -87,6 +101,8 @@ Partial Class MDIParent1
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents الإرسالالسريعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents الكتابالمقدسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents القاموسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents openroom As System.Windows.Forms.ToolStripTextBox

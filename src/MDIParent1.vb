@@ -23,4 +23,15 @@ Public Class MDIParent1
         quick.MdiParent = Me
         quick.Show()
     End Sub
+
+    Private Sub الكتابالمقدسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles الكتابالمقدسToolStripMenuItem.Click
+        bible.MdiParent = Me
+        bible.Show()
+    End Sub
+
+    Private Sub القاموسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles القاموسToolStripMenuItem.Click
+        dict.MdiParent = Me
+        dict.Show()
+        dict.TabControl1.SelectedIndex = 1
+    End Sub
 End Class

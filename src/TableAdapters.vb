@@ -99,6 +99,24 @@ Namespace svdDataSetTableAdapters
         End Function
     End Class
 
+    Public Class SefrsTableAdapter
+        Inherits SqliteTableAdapter
+
+        '''<summary>All books, in their order.</summary>
+        Public Function Fill(ByVal dataTable As svdDataSet.SefrsDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT ID, Sefr, Type, EnglishName, ArabicName, adad_no, sefr_no FROM Sefrs ORDER BY ID")
+        End Function
+    End Class
+
+    Public Class chapterTableAdapter
+        Inherits SqliteTableAdapter
+
+        '''<summary>The verses of the chapter of book.</summary>
+        Public Function Fill(ByVal dataTable As svdDataSet.chapterDataTable, ByVal book As Integer, ByVal chapter As Integer) As Integer
+            Return Me.FillTable(dataTable, "SELECT ID, Book, Chapter, Verse, Scripture FROM svd WHERE Book = @book AND Chapter = @chapter ORDER BY Verse", book, chapter)
+        End Function
+    End Class
+
     Public Class bookTableAdapter
         Inherits SqliteTableAdapter
     End Class

@@ -28,6 +28,8 @@ Partial Class clarck
         Me.Label3 = New System.Windows.Forms.Label
         Me.adadno = New System.Windows.Forms.Label
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.الترجمةإلىالعربيةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.TafasirDataSet = New LantaVik.tafasirDataSet
         Me.SefrscomTableAdapter = New LantaVik.tafasirDataSetTableAdapters.sefrscomTableAdapter
@@ -121,6 +123,7 @@ Partial Class clarck
         '
         'RichTextBox1
         '
+        Me.RichTextBox1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.RichTextBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -132,6 +135,19 @@ Partial Class clarck
         Me.RichTextBox1.Size = New System.Drawing.Size(786, 408)
         Me.RichTextBox1.TabIndex = 1
         Me.RichTextBox1.Text = ""
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الترجمةإلىالعربيةToolStripMenuItem})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(170, 26)
+        '
+        'الترجمةإلىالعربيةToolStripMenuItem
+        '
+        Me.الترجمةإلىالعربيةToolStripMenuItem.Name = "الترجمةإلىالعربيةToolStripMenuItem"
+        Me.الترجمةإلىالعربيةToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
+        Me.الترجمةإلىالعربيةToolStripMenuItem.Text = "الترجمة إلى العربية"
         '
         'BindingSource1
         '
@@ -303,4 +319,6 @@ Partial Class clarck
     Friend WithEvents BindingSource5 As System.Windows.Forms.BindingSource
     Friend WithEvents EnglishTableAdapter As LantaVik.dictDataSetTableAdapters.englishTableAdapter
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents الترجمةإلىالعربيةToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -19,7 +19,7 @@ Public Class clarck
         End If
     End Sub
 
-    Private Sub الترجمةإلىالعربيةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub الترجمةإلىالعربيةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles الترجمةإلىالعربيةToolStripMenuItem.Click
         dict.MdiParent = MDIParent1
         dict.Show()
         dict.TabControl1.SelectedIndex = 1

@@ -10,11 +10,15 @@ Friend Module Program
     End Property
 
     ''' <summary>
-    ''' Shows the main window on a fresh database and clicks the menu item that opens a child.
+    ''' Shows the main window on a fresh database, with the children that an earlier test opened
+    ''' closed, and clicks the menu item that opens a child.
     ''' </summary>
     Public Sub Open(ByVal menuItem As Func(Of LantaVik.MDIParent1, ToolStripItem))
         TestDatabase.Fresh()
         Forms.MDIParent1.Show()
+        For Each child In Forms.MDIParent1.MdiChildren
+            child.Close()
+        Next
         menuItem(Forms.MDIParent1).PerformClick()
     End Sub
 

@@ -1,15 +1,9 @@
 Public Class QuickTests
-    Implements IDisposable
-
     Private ReadOnly form As LantaVik.quick
 
     Public Sub New()
         Program.Open(Function(main) main.الإرسالالسريعToolStripMenuItem)
         form = Forms.quick
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
     End Sub
 
     <Fact>
