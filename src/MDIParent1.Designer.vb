@@ -20,6 +20,7 @@ Partial Class MDIParent1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip
+        Me.البحثفيالنصوصToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.الإرسالالسريعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.القاموسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.الكتابالمقدسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -32,12 +33,18 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.الإرسالالسريعToolStripMenuItem, Me.الكتابالمقدسToolStripMenuItem, Me.القاموسToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.البحثفيالنصوصToolStripMenuItem, Me.الإرسالالسريعToolStripMenuItem, Me.الكتابالمقدسToolStripMenuItem, Me.القاموسToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(792, 24)
         Me.MenuStrip.TabIndex = 5
         Me.MenuStrip.Text = "MenuStrip"
+        '
+        'البحثفيالنصوصToolStripMenuItem
+        '
+        Me.البحثفيالنصوصToolStripMenuItem.Name = "البحثفيالنصوصToolStripMenuItem"
+        Me.البحثفيالنصوصToolStripMenuItem.Size = New System.Drawing.Size(105, 20)
+        Me.البحثفيالنصوصToolStripMenuItem.Text = "البحث في النصوص"
         '
         'الإرسالالسريعToolStripMenuItem
         '
@@ -100,6 +107,7 @@ Partial Class MDIParent1
 
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents البحثفيالنصوصToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents الإرسالالسريعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents الكتابالمقدسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents القاموسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -19,6 +19,11 @@ Public Class MDIParent1
         If hwndi(0) = IntPtr.Zero Then openroom.Text = ""
     End Sub
 
+    Private Sub البحثفيالنصوصToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles البحثفيالنصوصToolStripMenuItem.Click
+        search.MdiParent = Me
+        search.Show()
+    End Sub
+
     Private Sub الإرسالالسريعToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles الإرسالالسريعToolStripMenuItem.Click
         quick.MdiParent = Me
         quick.Show()

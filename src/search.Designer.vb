@@ -133,6 +133,7 @@ Partial Class search
         DataGridViewCellStyle13.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle13.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.resultdatagrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle13
+        Me.resultdatagrid.ColumnHeadersHeight = 40
         Me.resultdatagrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.resultdatagrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.السفرDataGridViewTextBoxColumn, Me.إصحDataGridViewTextBoxColumn, Me.DataGridViewTextBoxColumn1, Me.النصDataGridViewTextBoxColumn, Me.BookDataGridViewTextBoxColumn})
         Me.resultdatagrid.ContextMenuStrip = Me.ContextMenuStrip1
@@ -143,6 +144,7 @@ Partial Class search
         Me.resultdatagrid.MultiSelect = False
         Me.resultdatagrid.Name = "resultdatagrid"
         Me.resultdatagrid.ReadOnly = True
+        Me.resultdatagrid.RowTemplate.Height = 40
         Me.resultdatagrid.RowHeadersVisible = False
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopLeft
         DataGridViewCellStyle15.Font = New System.Drawing.Font("Arabic Transparent", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))

@@ -44,7 +44,7 @@ Public Class search
         bible.NumericUpDown2.Value = resultdatagrid.SelectedCells(1).Value
         bible.NumericUpDown3.Value = resultdatagrid.SelectedCells(2).Value
     End Sub
-    Private Sub resultdatagrid_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub resultdatagrid_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles resultdatagrid.MouseDown
         Dim ptl As Point
         If MouseButtons = Windows.Forms.MouseButtons.Right Then
             ptl.X = e.X

@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class BibleTests
     Private ReadOnly form As LantaVik.bible
 

@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class DictTests
     Private ReadOnly form As LantaVik.dict
 

@@ -29,4 +29,35 @@ Friend Module Program
         Dim method = target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing)
         method.Invoke(target, New Object() {args})
     End Sub
+
+    ''' <summary>
+    ''' Runs an act that shows a message box, answers the box, and returns the box's text.
+    ''' </summary>
+    Public Function AnswerMessageBox(ByVal act As Action) As String
+        Dim text As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                       text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)
+                                       box.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        act()
+        timer.Dispose()
+        Return text
+    End Function
 End Module
+
+''' <summary>
+''' The tests drive one program, one test at a time; its main window is disposed once they have all
+''' run, before Mono's finalizers would dispose its controls out of order.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramCollection), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.MDIParent1.Dispose()
+    End Sub
+End Class

@@ -1,3 +1,4 @@
+<Collection("Program")>
 Public Class QuickTests
     Private ReadOnly form As LantaVik.quick
 
