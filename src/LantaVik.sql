@@ -13,7 +13,9 @@ CREATE TABLE sub1 (id INTEGER PRIMARY KEY AUTOINCREMENT, subid INTEGER, sub TEXT
 -- The Quran: one row an aya.
 CREATE TABLE Qr (id INTEGER PRIMARY KEY, sora_name TEXT, aya INTEGER, nass TEXT, english TEXT);
 
--- The six works of dic: four in Arabic, two in English (isbe's Definition is RTF body text).
+-- The six works of dic: four in Arabic, two in English (isbe's Definition is RTF body text, from a
+-- paragraph mark, which dic replaces with the entry's title).
+-- The bodies of ency and moheet begin with their title, which dic styles as the heading.
 CREATE TABLE ency (id INTEGER PRIMARY KEY, tit TEXT, text TEXT);
 CREATE TABLE kamous (id INTEGER PRIMARY KEY, mot TEXT, def TEXT);
 CREATE TABLE lahot (id INTEGER PRIMARY KEY, mot TEXT, def TEXT);
@@ -63,22 +65,22 @@ INSERT INTO Qr VALUES (9, 'الإخلاص', 2, 'الله الصمد', NULL);
 INSERT INTO Qr VALUES (10, 'الإخلاص', 3, 'لم يلد ولم يولد', NULL);
 INSERT INTO Qr VALUES (11, 'الإخلاص', 4, 'ولم يكن له كفوا أحد', NULL);
 
-INSERT INTO ency VALUES (1, 'أورشليم', 'مدينة داود، وفيها بنى سليمان الهيكل.');
-INSERT INTO ency VALUES (2, 'أيوب', 'رجل بار من أرض عوص امتحن بالتجارب فصبر.');
-INSERT INTO ency VALUES (3, 'بيت لحم', 'مدينة في اليهودية، وفيها ولد داود.');
+INSERT INTO ency VALUES (1, 'أورشليم', 'أورشليم: مدينة داود، وفيها بنى سليمان الهيكل.');
+INSERT INTO ency VALUES (2, 'أيوب', 'أيوب: رجل بار من أرض عوص امتحن بالتجارب فصبر.');
+INSERT INTO ency VALUES (3, 'بيت لحم', 'بيت لحم: مدينة في اليهودية، وفيها ولد داود.');
 INSERT INTO kamous VALUES (1, 'أخنوخ', 'ابن يارد، سار مع الله ولم يوجد لأن الله أخذه.');
 INSERT INTO kamous VALUES (2, 'أندراوس', 'أحد التلاميذ، أخو سمعان بطرس، وكان صيادا.');
 INSERT INTO kamous VALUES (3, 'بولس', 'رسول الأمم، وكتب رسائل كثيرة إلى الكنائس.');
 INSERT INTO lahot VALUES (1, 'أمانة', 'الثبات على العهد والصدق في القول والعمل.');
 INSERT INTO lahot VALUES (2, 'بر', 'الاستقامة أمام الله، وهو عطية يهبها للمؤمن.');
-INSERT INTO moheet VALUES (1, 'أسفار', 'كتب العهدين، وعددها في هذا الكتاب ستة وستون.');
-INSERT INTO moheet VALUES (2, 'بركة', 'عطية من الله، وتقال أيضا للدعاء بالخير.');
+INSERT INTO moheet VALUES (1, 'أسفار', 'أسفار: كتب العهدين، وعددها في هذا الكتاب ستة وستون.');
+INSERT INTO moheet VALUES (2, 'بركة', 'بركة: عطية من الله، وتقال أيضا للدعاء بالخير.');
 INSERT INTO catho VALUES (1, 'Abel', 'The second son of Adam, a keeper of sheep, slain by his brother Cain.');
 INSERT INTO catho VALUES (2, 'Advent', 'The season of waiting before the feast of the birth of Christ.');
 INSERT INTO catho VALUES (3, 'Baptism', 'The washing with water in the name of the Father, and of the Son, and of the Holy Ghost.');
-INSERT INTO isbe VALUES (1, 'Aaron', 'The elder brother of Moses and the first high priest {\i Ex 4:14}.');
-INSERT INTO isbe VALUES (2, 'Abel', 'The keeper of sheep, whose offering was accepted {\i Gen 4:4}.');
-INSERT INTO isbe VALUES (3, 'Babel', 'The city where the kings of the plain built a tower {\i Gen 11:9}.');
+INSERT INTO isbe VALUES (1, 'Aaron', '\par The elder brother of Moses and the first high priest {\i Ex 4:14}.');
+INSERT INTO isbe VALUES (2, 'Abel', '\par The keeper of sheep, whose offering was accepted {\i Gen 4:4}.');
+INSERT INTO isbe VALUES (3, 'Babel', '\par The city where the kings of the plain built a tower {\i Gen 11:9}.');
 
 INSERT INTO english VALUES (1, 'sheep', 'sheep', 'animals', 'noun', 'a woolly animal', '@1@');
 INSERT INTO english VALUES (2, 'brother', 'brother', 'family', 'noun', 'a son of the same parents', '@2@');

@@ -22,6 +22,7 @@ Partial Class MDIParent1
         Me.MenuStrip = New System.Windows.Forms.MenuStrip
         Me.البحثفيالنصوصToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.الإرسالالسريعToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.القواميسالكتابيةToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.القاموسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.الكتابالمقدسToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip = New System.Windows.Forms.ToolStrip
@@ -33,7 +34,7 @@ Partial Class MDIParent1
         '
         'MenuStrip
         '
-        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.البحثفيالنصوصToolStripMenuItem, Me.الإرسالالسريعToolStripMenuItem, Me.الكتابالمقدسToolStripMenuItem, Me.القاموسToolStripMenuItem})
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.البحثفيالنصوصToolStripMenuItem, Me.الإرسالالسريعToolStripMenuItem, Me.القواميسالكتابيةToolStripMenuItem, Me.الكتابالمقدسToolStripMenuItem, Me.القاموسToolStripMenuItem})
         Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip.Name = "MenuStrip"
         Me.MenuStrip.Size = New System.Drawing.Size(792, 24)
@@ -51,6 +52,12 @@ Partial Class MDIParent1
         Me.الإرسالالسريعToolStripMenuItem.Name = "الإرسالالسريعToolStripMenuItem"
         Me.الإرسالالسريعToolStripMenuItem.Size = New System.Drawing.Size(95, 20)
         Me.الإرسالالسريعToolStripMenuItem.Text = "الإرسال السريع"
+        '
+        'القواميسالكتابيةToolStripMenuItem
+        '
+        Me.القواميسالكتابيةToolStripMenuItem.Name = "القواميسالكتابيةToolStripMenuItem"
+        Me.القواميسالكتابيةToolStripMenuItem.Size = New System.Drawing.Size(110, 20)
+        Me.القواميسالكتابيةToolStripMenuItem.Text = "القواميس الكتابية"
         '
         'الكتابالمقدسToolStripMenuItem
         '
@@ -109,6 +116,7 @@ Partial Class MDIParent1
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents البحثفيالنصوصToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents الإرسالالسريعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents القواميسالكتابيةToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents الكتابالمقدسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents القاموسToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip

@@ -29,6 +29,11 @@ Public Class MDIParent1
         quick.Show()
     End Sub
 
+    Private Sub القواميسالكتابيةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles القواميسالكتابيةToolStripMenuItem.Click
+        dic.MdiParent = Me
+        dic.Show()
+    End Sub
+
     Private Sub الكتابالمقدسToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles الكتابالمقدسToolStripMenuItem.Click
         bible.MdiParent = Me
         bible.Show()

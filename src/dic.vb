@@ -241,7 +241,7 @@ Public Class dic
 
     End Sub
 
-    Private Sub RichTextBox1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RichTextBox1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.SelectionChanged
 
         If RichTextBox1.SelectionLength > 2 And TabControl1.SelectedIndex > 3 Then ToolStripMenuItem1.Enabled = True Else ToolStripMenuItem1.Enabled = False
 

@@ -27,7 +27,7 @@ Public Class BibleTests
                      "4 فيه كانت الحياة، والحياة كانت نور الناس." & vbLf & _
                      "5 والنور يضيء في الظلمة، والظلمة لم تدركه." & vbLf, form.RichTextBox1.Text)
         Assert.Equal("5 والنور يضيء في الظلمة، والظلمة لم تدركه.", form.RichTextBox1.SelectedText)
-        Assert.Equal(Drawing.Color.Red.ToArgb(), form.RichTextBox1.SelectionColor.ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), form.RichTextBox1.SelectionColor.ToArgb())
     End Sub
 
     <Fact>
