@@ -57,4 +57,13 @@ Public Class BibleTests
         Program.Raise(clarck.RichTextBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("    light: نور:الجذر :نور/المجال :الطبيعة/النوع :اسم/المعنى :الضياء//", clarck.RichTextBox2.Text)
     End Sub
+
+    <Fact>
+    Public Sub ClarcksSelectionIsTranslatedInDict()
+        Dim clarck = OpenClarck()
+        clarck.RichTextBox1.Select(clarck.RichTextBox1.Find("light") - 1, 7)
+        clarck.الترجمةإلىالعربيةToolStripMenuItem.PerformClick()
+        Assert.Equal("light", Forms.dict.TextBox1.Text)
+        Assert.StartsWith("    Light: نور", Forms.dict.RichTextBox1.Text)
+    End Sub
 End Class

@@ -8,6 +8,8 @@ Public Class MainWindowTests
         Assert.True(main.IsMdiContainer)
         Assert.Equal("برنامج النصوص", main.Text)
         Assert.Same(main.MenuStrip, main.MainMenuStrip)
+        Assert.Equal({"البحث في النصوص", "الإرسال السريع", "القواميس الكتابية", "الكتاب المقدس", "القاموس"},
+                     main.MenuStrip.Items.Cast(Of ToolStripItem).Select(Function(item) item.Text))
     End Sub
 
     <Fact>
