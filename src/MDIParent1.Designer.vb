@@ -89,6 +89,7 @@ Partial Class MDIParent1
         'openroom
         '
         Me.openroom.Name = "openroom"
+        Me.openroom.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         Me.openroom.Size = New System.Drawing.Size(200, 25)
         '
         'MDIParent1
