@@ -24,8 +24,10 @@ Public Class bible
             RichTextBox1.AppendText(verse.Verse & " " & verse.Scripture & vbLf)
             If verse.Verse = NumericUpDown3.Value Then length = RichTextBox1.TextLength - marked - 1
         Next
-        RichTextBox1.Select(marked, length)
-        RichTextBox1.SelectionColor = Color.Red
+        If length > 0 Then
+            RichTextBox1.Select(marked, length)
+            RichTextBox1.SelectionColor = Color.Red
+        End If
         RichTextBox1.ScrollToCaret()
     End Sub
 

@@ -31,6 +31,23 @@ Public Class BibleTests
     End Sub
 
     <Fact>
+    Public Sub AfterAChapterWithNoVersesOnlyTheChosenVerseIsRed()
+        form.sefrstree.SelectedNode = form.sefrstree.Nodes.Item("43")
+        form.NumericUpDown2.Value = 3
+        form.NumericUpDown3.Value = 16
+        form.sefrstree.SelectedNode = form.sefrstree.Nodes.Item("19")
+        form.NumericUpDown3.Value = 2
+        Assert.Equal("", form.RichTextBox1.Text)
+        form.NumericUpDown2.Value = 23
+        Dim first = form.RichTextBox1.Text.IndexOf(vbLf)
+        form.RichTextBox1.Select(0, first)
+        Assert.Equal(Color.Black.ToArgb(), form.RichTextBox1.SelectionColor.ToArgb())
+        form.RichTextBox1.Select(first + 1, form.RichTextBox1.TextLength - first - 2)
+        Assert.Equal("2 في مراع خضر يربضني. إلى مياه الراحة يوردني.", form.RichTextBox1.SelectedText)
+        Assert.Equal(Color.Red.ToArgb(), form.RichTextBox1.SelectionColor.ToArgb())
+    End Sub
+
+    <Fact>
     Public Sub ClarckShowsTheCommentsOnTheVerseAndFindsAWordAgainAndAgain()
         Dim clarck = OpenClarck()
         Assert.Equal({"التكوين", "1", "1"}, {clarck.sefrname.Text, clarck.eshahno.Text, clarck.adadno.Text})
