@@ -334,7 +334,7 @@ Public Class dic
             w = Replace(w, Chr(147), "")
             w = Replace(w, Chr(148), "")
 
-            RichTextBox1.Select(i1, ii - i1)
+            RichTextBox1.Select(i1 - 1, ii - i1 - 1)
             RichTextBox1.SelectionColor = Color.Blue
 
 

@@ -72,6 +72,7 @@ Public Class DicTests
         form.RichTextBox1.Select(form.RichTextBox1.Find("sheep") + 1, 0)
         Program.Raise(form.RichTextBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("    Sheep: خروف:الجذر :خرف/المجال :الحيوان/النوع :اسم/المعنى :ولد الضأن//", form.RichTextBox2.Text)
+        Assert.Equal("sheep,", form.RichTextBox1.SelectedText)
         form.TabControl1.SelectedIndex = 5
         form.ListBox1.SelectedIndex = 1
         Assert.Equal(" Abel" & vbCrLf & vbLf & "The keeper of sheep, whose offering was accepted Gen 4:4.", form.RichTextBox1.Text.TrimEnd())
@@ -84,19 +85,19 @@ Public Class DicTests
     End Sub
 
     <Fact>
-    Public Sub ASelectionInAnEnglishWorkIsTranslatedInDict()
-        form.TabControl1.SelectedIndex = 5
-        form.TextBox1.Text = "Babel"
+    Public Sub AClickedWordInAnEnglishWorkIsTranslatedInDict()
+        form.TabControl1.SelectedIndex = 4
         form.ListBox1.SelectedIndex = 0
-        form.RichTextBox1.Select(form.RichTextBox1.Find("kings") - 1, 7)
+        form.RichTextBox1.Select(form.RichTextBox1.Find("brother") + 1, 0)
+        Program.Raise(form.RichTextBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Program.Raise(form.RichTextBox1, "OnSelectionChanged", EventArgs.Empty)
         Assert.True(form.ToolStripMenuItem1.Enabled)
         form.ToolStripMenuItem1.PerformClick()
         Assert.False(form.ToolStripMenuItem1.Enabled)
         Dim dict = Forms.dict
         Assert.Equal(1, dict.TabControl1.SelectedIndex)
-        Assert.Equal("kings", dict.TextBox1.Text)
-        Assert.StartsWith("    King: ملك", dict.RichTextBox1.Text)
+        Assert.Equal("brother", dict.TextBox1.Text)
+        Assert.StartsWith("    Brother: أخ", dict.RichTextBox1.Text)
         form.TabControl1.SelectedIndex = 0
         form.RichTextBox1.Select(1, 4)
         Program.Raise(form.RichTextBox1, "OnSelectionChanged", EventArgs.Empty)
