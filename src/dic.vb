@@ -307,7 +307,7 @@ Public Class dic
             i1 = i
             ii = InStr(i1 + 1, w, " ")
 
-            If ii = 0 Then ii = Len(w)
+            If ii = 0 Then ii = Len(w) + 1
 
             ' The word ends at whichever comes first, the next space or the next LF.
             a = InStr(i1 + 1, w, vbLf)

@@ -73,6 +73,10 @@ Public Class DicTests
         Program.Raise(form.RichTextBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("    Sheep: خروف:الجذر :خرف/المجال :الحيوان/النوع :اسم/المعنى :ولد الضأن//", form.RichTextBox2.Text)
         Assert.Equal("sheep,", form.RichTextBox1.SelectedText)
+        form.RichTextBox1.Select(form.RichTextBox1.TextLength, 0)
+        Program.Raise(form.RichTextBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal("   ", form.RichTextBox2.Text)
+        Assert.Equal(0, form.RichTextBox1.SelectionLength)
         form.TabControl1.SelectedIndex = 5
         form.ListBox1.SelectedIndex = 1
         Assert.Equal(" Abel" & vbCrLf & vbLf & "The keeper of sheep, whose offering was accepted Gen 4:4.", form.RichTextBox1.Text.TrimEnd())
