@@ -4,7 +4,7 @@ Public Class clarck
     Public adad As Integer
     Private sen
     Private ev As EventArgs
-    Private j As Integer
+    Private j As Integer = -1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" Then
@@ -78,8 +78,11 @@ Public Class clarck
         'find idnumber
         Try
             EnglishTableAdapter.Fillexactword(DictDataSet.english, valuefinded)
-        Catch
-
+        Catch ex As Exception
+            DictDataSet.english.Clear()
+            RichTextBox2.Clear()
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         'if no record in dictionary the word may be in the plural
@@ -88,8 +91,11 @@ Public Class clarck
             valuefinded = Strings.Left(valuefinded, valuefinded.Length - 1)
             Try
                 EnglishTableAdapter.Fillexactword(DictDataSet.english, valuefinded)
-            Catch
-
+            Catch ex As Exception
+                DictDataSet.english.Clear()
+                RichTextBox2.Clear()
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
         End If
 

@@ -55,6 +55,9 @@ Public Class BibleTests
         Const chapter = "This chapter gives the account of the creation in six days."
         Const verse = "In the beginning: before all time, God created the heavens and the earth."
         Assert.Equal(book & vbLf & vbLf & chapter & vbLf & vbLf & verse, clarck.RichTextBox1.Text)
+        clarck.TextBox1.Text = "Genesis"
+        clarck.Button1.PerformClick()
+        Assert.Equal("Genesis", clarck.RichTextBox1.SelectedText)
         Dim second = clarck.RichTextBox1.Text.LastIndexOf("beginning")
         clarck.TextBox1.Text = "beginning"
         clarck.Button1.PerformClick()
