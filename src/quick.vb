@@ -75,8 +75,8 @@ Public Class quick
         api.Palsend(MDIParent1.hwndi(1))
     End Sub
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        ' Search needs at least three characters. Shorter text only blanks both verse boxes and
-        ' leaves the last results, labels and counter in place.
+        ' Search needs at least three characters. Shorter text blanks both verse boxes, empties
+        ' the counter and leaves the last results and labels in place.
         If TextBox3.TextLength > 2 Then
 
 
@@ -99,6 +99,7 @@ Public Class quick
                     result.Text = "/0"
                     sora.Text = ""
                     aya.Text = ""
+                    RichTextBox2.Text = ""
                     ' With both bounds at 0 the Value becomes 0, which the ValueChanged handler
                     ' skips.
                     NumericUpDown4.Minimum = 0
@@ -125,11 +126,14 @@ Public Class quick
                     sefr.Text = ""
                     eshah.Text = ""
                     adad.Text = ""
+                    RichTextBox1.Text = ""
                 End If
             End If
         Else
             RichTextBox1.Text = ""
             RichTextBox2.Text = ""
+            NumericUpDown4.Minimum = 0
+            NumericUpDown4.Maximum = 0
         End If
     End Sub
     Dim sen As Object, ev As System.EventArgs

@@ -54,8 +54,14 @@ Public Class QuickTests
         form.NumericUpDown4.Value = 2
         Assert.Equal("الرحمن الرحيم", form.RichTextBox2.Text)
         Assert.Equal("3", form.aya.Text)
+        form.TextBox3.Text = "الرحيمة"
+        Assert.Equal("", form.RichTextBox2.Text)
+        form.TextBox3.Text = "الرحيم"
         form.TextBox3.Text = "ال"
         Assert.Equal("", form.RichTextBox2.Text)
+        form.TabControl1.SelectedIndex = 1
+        form.NumericUpDown4.UpButton()
+        Assert.Equal("", form.RichTextBox1.Text)
     End Sub
 
     <Fact>
