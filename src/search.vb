@@ -54,12 +54,14 @@ Public Class search
         ' With no rows, the actions that read SelectedCells are turned off.
         If resultdatagrid.Rows.Count > 0 Then
             فتحالToolStripMenuItem.Enabled = True
+            نسخالنصToolStripMenuItem.Enabled = True
             إضافةالنصإلىالمواضيعToolStripMenuItem.Enabled = True
             Button1.Enabled = True
             Button2.Enabled = True
             Button3.Enabled = True
         Else
             فتحالToolStripMenuItem.Enabled = False
+            نسخالنصToolStripMenuItem.Enabled = False
             إضافةالنصإلىالمواضيعToolStripMenuItem.Enabled = False
             Button1.Enabled = False
             Button2.Enabled = False
@@ -68,8 +70,8 @@ Public Class search
     End Sub
 
     Private Sub إضافةالنصإلىالمواضيعToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles إضافةالنصإلىالمواضيعToolStripMenuItem.Click
-        addsub.Show()
         addsub.StartPosition = FormStartPosition.CenterParent
+        addsub.Show()
         addsub.sefr.Text = resultdatagrid.SelectedCells(0).Value
         addsub.eshahno.Text = resultdatagrid.SelectedCells(1).Value
         addsub.adadno.Text = resultdatagrid.SelectedCells(2).Value
@@ -89,7 +91,7 @@ Public Class search
     End Sub
 
     Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
-        If MDIParent1.openroom.Text <> "" Then
+        If MDIParent1.openroom.Text <> "" And resultdatagrid.Rows.Count > 0 Then
             إرسالالنصإلىالغرفةToolStripMenuItem.Enabled = True
         Else
             إرسالالنصإلىالغرفةToolStripMenuItem.Enabled = False

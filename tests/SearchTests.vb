@@ -69,6 +69,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub CopyPutsTheRowOnTheClipboard()
+        Assert.False(form.نسخالنصToolStripMenuItem.Enabled)
         form.mot1.Text = "يضيء"
         form.نسخالنصToolStripMenuItem.PerformClick()
         Assert.Equal("ـ{ يوحنا إ 1} {ع 5 " & John15 & " }ـ", Clipboard.GetText())
@@ -76,13 +77,15 @@ Public Class SearchTests
 
     <Fact>
     Public Sub SendPutsTheRowOnTheClipboardForTheRoomThatIsOpen()
+        Forms.MDIParent1.openroom.Text = "غرفة"
         Program.Raise(form.ContextMenuStrip1, "OnOpening", New ComponentModel.CancelEventArgs())
         Assert.False(form.إرسالالنصإلىالغرفةToolStripMenuItem.Enabled)
-        Forms.MDIParent1.openroom.Text = "غرفة"
+        form.mot1.Text = "يضيء"
         Program.Raise(form.ContextMenuStrip1, "OnOpening", New ComponentModel.CancelEventArgs())
         Assert.True(form.إرسالالنصإلىالغرفةToolStripMenuItem.Enabled)
         Forms.MDIParent1.openroom.Text = ""
-        form.mot1.Text = "يضيء"
+        Program.Raise(form.ContextMenuStrip1, "OnOpening", New ComponentModel.CancelEventArgs())
+        Assert.False(form.إرسالالنصإلىالغرفةToolStripMenuItem.Enabled)
         form.Button1.PerformClick()
         Assert.Equal("{ يوحنا إ 1}{ع 5 " & John15 & "}", Clipboard.GetText())
     End Sub
