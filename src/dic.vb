@@ -129,7 +129,7 @@ Public Class dic
                 Me.RichTextBox1.Select(a, Me.TextBox1.TextLength)
                 Me.RichTextBox1.SelectionColor = Color.Red
                 ' Tab indexes below 4 are Arabic works and the rest are English. The same split is
-                ' used at 1303, 1340 and 1386.
+                ' used when a tab is chosen, when text is selected and when a word is clicked.
                 If TabControl1.SelectedIndex < 4 Then
                     RichTextBox1.SelectionFont = New Font("Arabic Transparent", 14.25!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
                 Else
